@@ -169,8 +169,6 @@ Public Class Form1
         Dim INSTALL_File As String
 
         INSTALL_File = pCurrentDir & "\html\install.html"
-        Dim XScroll As Integer = wb1.Document.Body.ScrollLeft
-        Dim YScroll As Integer = wb1.Document.Body.ScrollTop
         wb1.Navigate(INSTALL_File)
     End Sub
 
