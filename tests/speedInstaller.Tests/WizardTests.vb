@@ -207,26 +207,17 @@ Public Class FinishTests
                End Sub)
     End Sub
 
-    <Fact>
-    Public Sub SuccessOfflineAsksForDataInstall()
+    <Theory>
+    <InlineData(False, "問題データのインストール")>
+    <InlineData(True, "インストール完了")>
+    Public Sub SuccessMessageFollowsNetwork(network As Boolean, title As String)
         Main.successF = True
+        If network Then Online("200 OK")
         Ui.Run(Sub()
                    Dim step5 As frm_050_Finish = DefaultForms.frm_050_Finish
                    step5.Show()
-                   Assert.Equal("問題データのインストール", step5.lblTitle.Text)
-                   Assert.True(step5.cmdInstallData.Visible)
-               End Sub)
-    End Sub
-
-    <Fact>
-    Public Sub SuccessOnlineSaysComplete()
-        Main.successF = True
-        Online("200 OK")
-        Ui.Run(Sub()
-                   Dim step5 As frm_050_Finish = DefaultForms.frm_050_Finish
-                   step5.Show()
-                   Assert.Equal("インストール完了", step5.lblTitle.Text)
-                   Assert.False(step5.cmdInstallData.Visible)
+                   Assert.Equal(title, step5.lblTitle.Text)
+                   Assert.Equal(Not network, step5.cmdInstallData.Visible)
                End Sub)
     End Sub
 End Class
