@@ -2,7 +2,7 @@
 
 ''' <summary>
 ''' Runs form work on one STA thread, where the program's default form instances live, and
-''' rethrows there what fails.
+''' rethrows on the test's thread what fails there.
 ''' </summary>
 Friend Module Ui
     Private ReadOnly work As New Concurrent.BlockingCollection(Of Action)
