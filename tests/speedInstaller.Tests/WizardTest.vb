@@ -74,6 +74,7 @@ Public MustInherit Class WizardTest
         Main.pNetwork = False
         Main.successF = False
         Main.pInstallFN = Nothing
+        Main.pCurrentDir = StubsDir()
         Main.pLocationX = 200
         Main.pLocationY = 100
         ' A proxy on a closed port: every request fails at once, as without network.

@@ -14,6 +14,16 @@ Public Class IndexTests
                    Assert.True(Open(Of frm_010_Check)().Visible)
                End Sub)
     End Sub
+
+    <Fact>
+    Public Sub ManualOpensFromTheDisc()
+        Ui.Run(Sub()
+                   Dim index As frm_000_Index = DefaultForms.frm_000_Index
+                   index.Show()
+                   index.cmdManual.PerformClick()
+                   Assert.True(index.Visible)
+               End Sub)
+    End Sub
 End Class
 
 Public Class CheckTests
@@ -138,14 +148,12 @@ End Class
 Public Class InstallTests
     Inherits WizardTest
 
-    ''' <summary>
-    ''' 「インストール手順とご注意点」 reveals the buttons, but its shell open throws under Mono.
-    ''' </summary>
     Private Shared Function StartInstall() As frm_040_Install
         Dim step4 As frm_040_Install = DefaultForms.frm_040_Install
         step4.Show()
-        step4.cmdInstall.Visible = True
-        step4.cmdCancel.Visible = True
+        step4.cmdAttention.PerformClick()
+        Assert.True(step4.cmdInstall.Visible)
+        Assert.True(step4.cmdCancel.Visible)
         step4.cmdInstall.PerformClick()
         Return step4
     End Function
