@@ -113,6 +113,7 @@ Module FunctionAS
                 Dim errres As System.Net.HttpWebResponse = _
                     DirectCast(ex.Response, _
                     System.Net.HttpWebResponse)
+                errres.Close()
             End If
         Finally
             ' Closes the response on every path.
