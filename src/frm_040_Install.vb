@@ -97,6 +97,11 @@ Public Class frm_040_Install
 
 
     Private Sub frmInstall_FormClosing(sender As Object, e As FormClosingEventArgs) Handles MyBase.FormClosing
+        If Not downloadClient Is Nothing Then
+            RemoveHandler downloadClient.DownloadProgressChanged, AddressOf downloadClient_DownloadProgressChanged
+            RemoveHandler downloadClient.DownloadFileCompleted, AddressOf downloadClient_DownloadFileCompleted
+            downloadClient.CancelAsync()
+        End If
         Me.Dispose()
 
     End Sub
