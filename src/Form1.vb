@@ -6,7 +6,7 @@ Public Class Form1
     Dim downloadClient As WebClient = Nothing
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
         Dim fileName As String = "C:\tmp\cai.exe"
-        Dim uri As Uri = New Uri("http://downloads.example/bin/cai840.exe")
+        Dim uri As Uri = New Uri("https://downloads.example/bin/cai840.exe")
 
         Button1.Enabled = False
         Button2.Enabled = True

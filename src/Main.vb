@@ -14,7 +14,7 @@ Module Main
     ' インターネット接続可能FLg
     Public pNetwork As Boolean = False
 
-    Public pDownInstallFN As String = "http://www.vendor.example/bin/setup.exe"
+    Public pDownInstallFN As String = "https://www.vendor.example/bin/setup.exe"
 
     ''' <summary>
     ''' Module fields initialise in textual order, so pCurrentDir must stay declared above the paths

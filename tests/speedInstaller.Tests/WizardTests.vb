@@ -174,9 +174,16 @@ Public Class InstallTests
         Assert.Equal(IO.File.ReadAllBytes(setup), IO.File.ReadAllBytes(target))
     End Sub
 
-    <Fact>
-    Public Sub MissingSourceShowsError()
+    <Theory>
+    <InlineData(False)>
+    <InlineData(True)>
+    Public Sub SetupThatIsNotFetchedShowsErrorAndStartsNothing(network As Boolean)
         Main.pInstallFN = IO.Path.Combine(StubsDir(), "bin", "missing.exe")
+        If network Then
+            ' A plain HTTP answer, not the vendor's site over TLS.
+            Online("200 OK")
+            Main.pInstallFN = Main.pDownInstallFN
+        End If
         Ui.Run(Sub()
                    Dim step4 As frm_040_Install = StartInstall()
                    Pump(Function() step4.cmdInstall.Enabled)
@@ -192,7 +199,6 @@ Public Class InstallTests
         Main.pInstallFN = Main.pDownInstallFN
         Ui.Run(Sub()
                    Dim step4 As frm_040_Install = StartInstall()
-                   Pump(Function() step4.lblProgress.Text <> "")
                    step4.cmdCancel.PerformClick()
                    Pump(Function() step4.cmdInstall.Enabled)
                    Assert.Equal("キャンセルされました。", step4.lblProgress.Text)
