@@ -178,12 +178,9 @@ Public Class InstallTests
     <InlineData(False)>
     <InlineData(True)>
     Public Sub SetupThatIsNotFetchedShowsErrorAndStartsNothing(network As Boolean)
-        Main.pInstallFN = IO.Path.Combine(StubsDir(), "bin", "missing.exe")
-        If network Then
-            ' A plain HTTP answer, not the vendor's site over TLS.
-            Online("200 OK")
-            Main.pInstallFN = Main.pDownInstallFN
-        End If
+        Main.pInstallFN = If(network, Main.pDownInstallFN, IO.Path.Combine(StubsDir(), "bin", "missing.exe"))
+        ' A plain HTTP answer, not the vendor's site over TLS.
+        If network Then Online("200 OK")
         Ui.Run(Sub()
                    Dim step4 As frm_040_Install = StartInstall()
                    Pump(Function() step4.cmdInstall.Enabled)
