@@ -2,7 +2,7 @@ Public Class Form2
 
     Private WithEvents WebBrowser As New ExWebBrowser
 
-    Private Sub Form1_Load(ByVal sender As Object, ByVal e As EventArgs) Handles MyBase.Load
+    Private Sub Form2_Load(ByVal sender As Object, ByVal e As EventArgs) Handles MyBase.Load
         ' WebBrowser を作成
         WebBrowser.Dock = DockStyle.Fill
         Me.Controls.Add(WebBrowser)
