@@ -54,21 +54,21 @@ Public Class ExWebBrowser
     End Sub
 
     Private Sub Body_MouseUp(sender As Object, e As HtmlElementEventArgs) Handles Body.MouseUp
-        RaiseEvent [MouseUp](New MouseEventArgs(e.MouseButtonsPressed, 1, e.ClientMousePosition.X, e.ClientMousePosition.Y, 0))
+        RaiseEvent MouseUp(New MouseEventArgs(e.MouseButtonsPressed, 1, e.ClientMousePosition.X, e.ClientMousePosition.Y, 0))
     End Sub
 
     Private Sub Body_MouseEnter(sender As Object, e As HtmlElementEventArgs) Handles Body.MouseEnter
-        RaiseEvent [MouseEnter](New MouseEventArgs(MouseButtons.None, 0, e.ClientMousePosition.X, e.ClientMousePosition.Y, 0))
+        RaiseEvent MouseEnter(New MouseEventArgs(MouseButtons.None, 0, e.ClientMousePosition.X, e.ClientMousePosition.Y, 0))
     End Sub
 
     Private Sub Body_MouseLeave(sender As Object, e As HtmlElementEventArgs) Handles Body.MouseLeave
-        RaiseEvent [MouseLeave](New MouseEventArgs(MouseButtons.None, 0, e.ClientMousePosition.X, e.ClientMousePosition.Y, 0))
+        RaiseEvent MouseLeave(New MouseEventArgs(MouseButtons.None, 0, e.ClientMousePosition.X, e.ClientMousePosition.Y, 0))
     End Sub
 
     Private Sub Body_MouseMove(sender As Object, e As HtmlElementEventArgs) Handles Body.MouseMove
         ' Reports MouseButtons.None even while a button is held, so drags cannot be detected
         ' from this event.
-        RaiseEvent [MouseMove](New MouseEventArgs(MouseButtons.None, 0, e.ClientMousePosition.X, e.ClientMousePosition.Y, 0))
+        RaiseEvent MouseMove(New MouseEventArgs(MouseButtons.None, 0, e.ClientMousePosition.X, e.ClientMousePosition.Y, 0))
     End Sub
 
     Private Sub Body_MouseOver(sender As Object, e As HtmlElementEventArgs) Handles Body.MouseOver
