@@ -76,17 +76,15 @@ Public Class Form1
     End Sub
 
     Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button3.Click
-        Dim RegKey As String                                            'サブキー（マシン名プロダクト名バージョン設定）
         Dim plate As String                                                 'プレート
         Dim id As String                                                             'id  
-        Dim plate_id As String                                              'プレート＋id
-        Dim University As String
+        Dim subKey As String
         Dim AccessID As String
 
         id = TextBox1.Text.Trim()
         AccessID = Mid(id, 1, 5)
         plate = Mid(id, 10, 1)
-        University = "Software\VB and VBA Program Settings\Speed突破！シリーズ_社会保険労務士過去問題集\Settings"
+        subKey = "Software\VB and VBA Program Settings\Speed突破！シリーズ_社会保険労務士過去問題集\Settings"
 
         If ID_Check(id) = False Then
             TextBox1.Text = ""
@@ -95,15 +93,15 @@ Public Class Form1
             Select Case plate
                 Case "1"                                                                            '1:社会保険労務士2:宅建3:行政書士
 
-                    University = "Software\VB and VBA Program Settings\Speed突破！シリーズ_社会保険労務士過去問題集\Settings"
+                    subKey = "Software\VB and VBA Program Settings\Speed突破！シリーズ_社会保険労務士過去問題集\Settings"
                 Case "2", "7"
-                    University = "Software\VB and VBA Program Settings\Speed突破！シリーズ_宅建過去問題集Premium\Settings"
+                    subKey = "Software\VB and VBA Program Settings\Speed突破！シリーズ_宅建過去問題集Premium\Settings"
                 Case "3"
-                    University = "Software\VB and VBA Program Settings\Speed突破！シリーズ_行政書士過去問題集\Settings"
+                    subKey = "Software\VB and VBA Program Settings\Speed突破！シリーズ_行政書士過去問題集\Settings"
             End Select
 
             Try
-                Dim _USER_REGKEY As RegistryKey = Registry.CurrentUser.OpenSubKey(University, True)
+                Dim _USER_REGKEY As RegistryKey = Registry.CurrentUser.OpenSubKey(subKey, True)
                 _USER_REGKEY.SetValue("PASSWORD", id)
                 _USER_REGKEY.SetValue("USERID", AccessID)
 
@@ -121,10 +119,9 @@ Public Class Form1
     Private Sub Button5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button5.Click
 
         Dim RegKey As RegistryKey                                ' レジストリキー（マシン名プロダクト名バージョン設定）       
-        Dim plate_id As String                                              'プレート＋id
         Dim plate As String                                                 'プレート
         Dim id As String                                                             'id
-        Dim University As String
+        Dim subKey As String
         Dim AccessID As String
 
         id = TextBox1.Text.Trim()
@@ -142,22 +139,22 @@ Public Class Form1
         Select Case plate
             Case "1"                                                                            '1:社会保険労務士2:宅建3:行政書士
 
-                University = "Software\VB and VBA Program Settings\Speed突破！シリーズ_社会保険労務士過去問題集\Settings"
+                subKey = "Software\VB and VBA Program Settings\Speed突破！シリーズ_社会保険労務士過去問題集\Settings"
             Case "2", "7"
-                University = "Software\VB and VBA Program Settings\Speed突破！シリーズ_宅建過去問題集Premium\Settings"
+                subKey = "Software\VB and VBA Program Settings\Speed突破！シリーズ_宅建過去問題集Premium\Settings"
             Case "3"
-                University = "Software\VB and VBA Program Settings\Speed突破！シリーズ_行政書士過去問題集\Settings"
+                subKey = "Software\VB and VBA Program Settings\Speed突破！シリーズ_行政書士過去問題集\Settings"
         End Select
 
-        RegKey = Registry.CurrentUser.CreateSubKey(University)      '書き込み用レジストリキーを作成
+        RegKey = Registry.CurrentUser.CreateSubKey(subKey)      '書き込み用レジストリキーを作成
 
         ' キーの書き込み
         RegKey.SetValue("PASSWORD", id)             'キーの追加
         RegKey.SetValue("USERID", AccessID)
 
         'オプションキー
-        University = "Software\VB and VBA Program Settings\Speed突破！シリーズ_オプションパック\Settings"
-        RegKey = Registry.CurrentUser.CreateSubKey(University)      '書き込み用レジストリキーを作成
+        subKey = "Software\VB and VBA Program Settings\Speed突破！シリーズ_オプションパック\Settings"
+        RegKey = Registry.CurrentUser.CreateSubKey(subKey)      '書き込み用レジストリキーを作成
         RegKey.SetValue("OP_PASSWORD", "004675009055") 'キーの追加
 
         RegKey.Close()
