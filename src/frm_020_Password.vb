@@ -34,8 +34,6 @@ Public Class frm_020_Password
 
         Dim sPassword As String = txtPassword.Text.Trim
 
-        Dim id_length As Double = 0
-
         lblMsg.Visible = False
         cmdNext.Enabled = False
 

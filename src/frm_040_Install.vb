@@ -20,8 +20,6 @@ Public Class frm_040_Install
 
         Main.successF = False
 
-        Dim path As String = Main.pCurrentDir + "\html\install.html"
-
     End Sub
 
     Private Sub cmdNext_Click(sender As Object, e As EventArgs) Handles cmdNext.Click
